@@ -1,0 +1,56 @@
+Partial Class Browser
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents MetroLabel5 As MetroSuite.MetroLabel
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents MetroButton10 As MetroSuite.MetroButton
+    Friend WithEvents MetroButton9 As MetroSuite.MetroButton
+    Friend WithEvents MetroLabel7 As MetroSuite.MetroLabel
+    Friend WithEvents MetroLabel6 As MetroSuite.MetroLabel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents MetroButton11 As MetroSuite.MetroButton
+    Friend WithEvents MetroButton12 As MetroSuite.MetroButton
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents InNeuenTabÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InNeuemFensterÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinkKopierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents MetroNavigationButton5 As MetroSuite.MetroNavigationButton
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents MetroLabel8 As MetroSuite.MetroLabel
+    Friend WithEvents MetroButton13 As MetroSuite.MetroButton
+    Friend WithEvents MetroButton14 As MetroSuite.MetroButton
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ImSelbenFensterÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InNeuemTabÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InNeuemFensterÖffnenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlsLesezeichenSetzenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MetroButton15 As MetroSuite.MetroButton
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents MetroButton17 As MetroSuite.MetroButton
+    Friend WithEvents MetroButton16 As MetroSuite.MetroButton
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents MetroButton18 As MetroSuite.MetroButton
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents MetroLabel9 As MetroSuite.MetroLabel
+    Friend WithEvents MetroButton19 As MetroSuite.MetroButton
+    Friend WithEvents MetroLabel10 As MetroSuite.MetroLabel
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ImAktuellenTabÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InNeuemTabÖffnenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InNeuemFensterÖffnenToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+End Class

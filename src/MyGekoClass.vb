@@ -1,0 +1,2 @@
+Class MyGekoClass
+End Class
