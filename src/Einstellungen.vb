@@ -54,6 +54,12 @@ Partial Public Class Einstellungen
     Friend WithEvents MetroLabel34 As MetroSuite.MetroLabel
     Friend WithEvents MetroLabel33 As MetroSuite.MetroLabel
 
+    Public Sub New()
+        InitializeComponent()
+        ' A window made anew after closing still gives new tabs the saved home address.
+        Me.TextBox2.Text = My.Settings.home
+    End Sub
+
     ''' <summary>
     ''' Returns 1 when every registry write succeeds and 0 when any step throws, such as when access
     ''' to HKEY_CLASSES_ROOT is denied. Keys written before the failure stay in place.
