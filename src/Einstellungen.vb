@@ -110,9 +110,63 @@ Partial Public Class Einstellungen
 
     End Function
 
-    Private Sub MetroButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MetroButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton1.Click
         Me.Close()
     End Sub
+
+
+    Private Sub Einstellungen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.MetroLabel9.Text = My.Application.Info.Version.ToString()
+        Me.MetroLabel11.Text = My.Application.Info.Version.Build.ToString()
+        Me.MetroLabel13.Text = My.Application.Info.CompanyName
+        Me.MetroLabel15.Text = My.Application.Info.Copyright
+        Me.MetroLabel17.Text = My.Application.Info.DirectoryPath
+        Me.MetroLabel19.Text = If(Environment.Is64BitOperatingSystem, "Ja", "Nein")
+        Me.MetroLabel21.Text = My.Computer.Name
+        Me.MetroLabel23.Text = Environment.UserName
+        Me.MetroLabel25.Text = (My.Computer.Info.TotalVirtualMemory \ 1048576).ToString()
+        Me.MetroLabel27.Text = (My.Computer.Info.TotalPhysicalMemory \ 1048576).ToString()
+        Me.Label16.Text = My.Computer.Info.OSFullName
+        Me.Label18.Text = My.Computer.Info.OSVersion
+    End Sub
+
+#Region "UserAgent und Anpassen"
+
+    Private Sub ComboBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.Click
+        Me.ComboBox2.DroppedDown = True
+    End Sub
+
+    Private Sub MetroButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton12.Click
+        My.Settings.useragent = Me.ComboBox2.Text
+        Me.Text = "User Agent wurde gesetzt - Einstellungen - Speedie Speednet"
+        Form1.Text = "User Agent wurde gesetzt - Einstellungen - Speedie Speednet"
+    End Sub
+
+    Private Sub MetroButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton13.Click
+        Me.ComboBox2.Text = "Speedie Speednet (Standard)"
+        My.Settings.useragent = Me.ComboBox2.Text
+        Me.Text = "User Agent wurde zurückgesetzt - Einstellungen - Speedie Speednet"
+        Form1.Text = "User Agent wurde zurückgesetzt - Einstellungen - Speedie Speednet"
+    End Sub
+
+    Private Sub MetroButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton14.Click
+        If Me.ColorDialog1.ShowDialog() = DialogResult.OK Then My.Settings.menucolor = Me.ColorDialog1.Color
+    End Sub
+
+    Private Sub MetroButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton15.Click
+        My.Settings.menucolor = Color.White
+    End Sub
+
+    Private Sub MetroButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton16.Click
+        Dim programm = Application.ExecutablePath
+        If Registerfile(".htm", "SpeednetHTML", programm, programm) = 1 AndAlso Registerfile(".html", "SpeednetHTML", programm, programm) = 1 Then
+            Me.Text = "Speednet ist jetzt Standardbrowser - Einstellungen - Speedie Speednet"
+        Else
+            Me.Text = "Standardbrowser konnte nicht gesetzt werden - Einstellungen - Speedie Speednet"
+        End If
+    End Sub
+
+#End Region
 
 
 #Region "Allgemein"
@@ -163,7 +217,7 @@ Partial Public Class Einstellungen
 #End Region
 
 
-    Private Sub Einstellungen_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Einstellungen_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' The label's current text is kept as the search choice. Save then writes every setting,
         ' including home.

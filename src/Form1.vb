@@ -56,9 +56,10 @@ Public Class Form1
         Einstellungen.MetroTextbox3.Text = My.Settings.home
         Einstellungen.MetroTextbox4.Text = My.Settings.home
         Einstellungen.TextBox2.Text = My.Settings.home
+        Einstellungen.MetroLabel5.Text = My.Settings.search
         ' For the default home page the two Metro boxes show the page title instead of the URL.
         ' TextBox2 keeps the URL used for navigation.
-        If Einstellungen.TextBox2.Text = "http://home-page.example/" Then
+        If Einstellungen.TextBox2.Text = "http://startseite.example/" Then
             Einstellungen.MetroTextbox3.Text = "Speedie Speednet - Startseite"
             Einstellungen.MetroTextbox4.Text = "Speedie Speednet - Startseite"
         End If

@@ -130,6 +130,13 @@ Namespace Global.MetroSuite
 
         Public Sub New()
             Alignment = TabAlignment.Left
+            DrawMode = TabDrawMode.OwnerDrawFixed
+        End Sub
+
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            Dim gewählt = e.Index = SelectedIndex
+            e.Graphics.FillRectangle(New SolidBrush(If(gewählt, SelectedItemColor, ItemColor)), e.Bounds)
+            TextRenderer.DrawText(e.Graphics, TabPages(e.Index).Text, Font, e.Bounds, If(gewählt, SelectedForeColor, ItemForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.HorizontalCenter)
         End Sub
     End Class
 
