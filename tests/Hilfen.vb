@@ -10,6 +10,7 @@ Imports System.Threading
 Public Class Hilfen
     Public Shared Adresse As String
     Public Shared LetzterUserAgent As String
+    Public Shared Aufrufe As Integer
     Private Shared Server As HttpListener
 
     <OneTimeSetUp>
@@ -31,17 +32,18 @@ Public Class Hilfen
             LetzterUserAgent = k.Request.UserAgent
             Dim pfad = k.Request.Url.AbsolutePath
             Dim daten As Byte()
-            If pfad = "/favicon.ico" Then
+            Aufrufe += 1
+            If pfad = "/favicon.ico" AndAlso k.Request.Url.Host = "127.0.0.1" Then
                 Using bild As New Bitmap(16, 16), ms As New IO.MemoryStream()
                     bild.SetPixel(1, 1, Color.Red)
                     bild.Save(ms, Imaging.ImageFormat.Png)
                     daten = ms.ToArray()
                 End Using
-            ElseIf pfad.StartsWith("/ohne") Then
+            ElseIf pfad = "/favicon.ico" Then
                 k.Response.StatusCode = 404
                 daten = {}
             Else
-                daten = Text.Encoding.UTF8.GetBytes("<html><head><title>Seite " & pfad.Trim("/"c) & "</title></head><body>Inhalt von " & pfad & "</body></html>")
+                daten = Text.Encoding.UTF8.GetBytes("<html><head><title>Seite " & pfad.Trim("/"c) & "</title></head><body>Inhalt von " & pfad & ", Aufruf " & Aufrufe & "</body></html>")
             End If
             k.Response.OutputStream.Write(daten, 0, daten.Length)
             k.Response.Close()
@@ -53,8 +55,8 @@ Public Class Hilfen
         Application.DoEvents()
     End Sub
 
-    Public Shared Sub Ticken(timer As Timer)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+    Public Shared Sub Ticken(timer As System.Windows.Forms.Timer)
+        GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Zeigt ein neues Hauptfenster und gibt seinen ersten Tab zurück.</summary>
@@ -65,6 +67,34 @@ Public Class Hilfen
         Application.DoEvents()
         Return fenster.MdiChildren(0)
     End Function
+
+    ''' <summary>Führt aktion mit dem nächsten modalen Fenster aus, sobald es offen ist.</summary>
+    Public Shared Sub Beantworten(aktion As Action(Of Form))
+        Dim vorher = Application.OpenForms.Cast(Of Form).ToList()
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso Not vorher.Contains(f))
+                               If dialog Is Nothing Then Return
+                               t.Stop()
+                               aktion(dialog)
+                           End Sub
+        t.Start()
+    End Sub
+
+    Public Shared Function Steuerelemente(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(k) {k}.Concat(Steuerelemente(k)))
+    End Function
+
+    ''' <summary>Drückt im Dialog den Knopf mit dieser Beschriftung.</summary>
+    Public Shared Sub Drücken(dialog As Form, beschriftung As String)
+        Steuerelemente(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = beschriftung).PerformClick()
+    End Sub
+
+    ''' <summary>Gibt im Dateidialog den Dateinamen ein und drückt knopf.</summary>
+    Public Shared Sub DateiWählen(dialog As Form, datei As String, knopf As String)
+        Steuerelemente(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = datei
+        Drücken(dialog, knopf)
+    End Sub
 
     <OneTimeTearDown>
     Public Sub Beenden()
