@@ -21,6 +21,7 @@ Public Class Hilfen
         Adresse = "http://127.0.0.1:" & port & "/"
         Server = New HttpListener()
         Server.Prefixes.Add(Adresse)
+        Server.Prefixes.Add(Adresse.Replace("127.0.0.1", "localhost"))
         Server.Start()
         Dim t As New Thread(AddressOf Antworten) With {.IsBackground = True}
         t.Start()
