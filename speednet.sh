@@ -21,6 +21,7 @@ fi
 case "$1" in
 test)
     dotnet build tests -v q -nologo
+    export XDG_DATA_HOME=$(mktemp -d)   # eigene My.Settings für die Tests
     rm -f TestResult.xml
     mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" tests/bin/Debug/net48/Speednet.Tests.dll --noheader --workers=0 || status=$?
     grep -o '<test-run [^>]*' TestResult.xml | sed 's/.* passed="\([0-9]*\)" failed="\([0-9]*\)".*/\1 passed, \2 failed/'

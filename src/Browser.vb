@@ -9,6 +9,18 @@ Imports System.Net
 Partial Public Class Browser
     Inherits System.Windows.Forms.Form
 
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     Private components As System.ComponentModel.IContainer
     Friend WithEvents ImStandardbrowserÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MetroButton20 As MetroSuite.MetroButton
