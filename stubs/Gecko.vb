@@ -51,6 +51,7 @@ Namespace Global.Gecko
             If Not Xpcom.Initialisiert Then Throw New InvalidOperationException("Xpcom.Initialize wurde nicht aufgerufen.")
             Multiline = True
             ScrollBars = ScrollBars.Both
+            ContextMenu = Nothing ' ein Rechtsklick zeigt den ContextMenuStrip statt des Textfeld-Menüs
         End Sub
 
         Public Sub Navigate(adresse As String)

@@ -19,7 +19,7 @@ Namespace Global.MdiTabStrip
 
         Private WithEvents Hauptfenster As Form
         Private WithEvents Abgleich As New Timer With {.Interval = 300, .Enabled = True}
-        Private WithEvents NeuerTab As New ToolStripButton With {.Alignment = ToolStripItemAlignment.Right}
+        Private WithEvents NeuerTab As New ToolStripButton With {.Alignment = ToolStripItemAlignment.Right, .Text = "+"}
         Private ReadOnly Symbole As New Dictionary(Of ToolStripItem, Icon)
         Public Property ActiveTabFont As Font
         Public Property InactiveTabFont As Font
