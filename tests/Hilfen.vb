@@ -30,7 +30,6 @@ Public Class Hilfen
     Private Shared Sub Antworten()
         Do
             Dim k = Server.GetContext()
-            LetzterUserAgent = k.Request.UserAgent
             Dim pfad = k.Request.Url.AbsolutePath
             Dim daten As Byte()
             Aufrufe += 1
@@ -44,6 +43,7 @@ Public Class Hilfen
                 k.Response.StatusCode = 404
                 daten = {}
             Else
+                LetzterUserAgent = k.Request.UserAgent
                 daten = Text.Encoding.UTF8.GetBytes("<html><head><title>Seite " & pfad.Trim("/"c) & "</title></head><body>Inhalt von " & pfad & ", Aufruf " & Aufrufe & "</body></html>")
             End If
             k.Response.OutputStream.Write(daten, 0, daten.Length)
