@@ -104,7 +104,7 @@ Namespace Global.Gecko
                 Dim titel = Regex.Match(inhalt, "<title>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
                 _DocumentTitle = If(titel.Success, WebUtility.HtmlDecode(titel.Groups(1).Value.Trim()), adresse)
                 If Not quelltext Then inhalt = WebUtility.HtmlDecode(Regex.Replace(Regex.Replace(inhalt, "<(script|style|title)\b.*?</\1>", "", RegexOptions.IgnoreCase Or RegexOptions.Singleline), "<[^>]*>", ""))
-                Text = inhalt.Replace(vbLf, vbCrLf)
+                Text = inhalt.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
             Catch ex As Exception
                 _DocumentTitle = adresse
                 Text = "Die Seite " & adresse & " konnte nicht geladen werden: " & ex.Message
