@@ -15,8 +15,7 @@ Public Class Form1
     End Function
 
     Public Function convBMPtoICO(ByVal theBMP As Image, ByVal newSize As Size) As Icon
-        Dim bm As New Bitmap(newSize.Width, newSize.Height)
-        bm = theBMP
+        Dim bm As New Bitmap(theBMP, newSize)
         Dim hIcon As IntPtr = bm.GetHicon()
         Return System.Drawing.Icon.FromHandle(hIcon)
     End Function

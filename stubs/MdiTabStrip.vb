@@ -87,7 +87,7 @@ Namespace Global.MdiTabStrip
                 If i = Items.Count - 1 Then Items.Insert(i, New ToolStripButton With {.AutoSize = False, .ImageAlign = ContentAlignment.MiddleLeft, .TextAlign = ContentAlignment.MiddleLeft})
                 Dim kind = kinder(i), tab = Items(i)
                 Dim aktiv = kind Is Hauptfenster.ActiveMdiChild
-                If MdiWindowState = MdiChildWindowState.Maximized AndAlso kind.WindowState <> FormWindowState.Maximized Then kind.WindowState = FormWindowState.Maximized
+                If aktiv AndAlso MdiWindowState = MdiChildWindowState.Maximized AndAlso kind.WindowState <> FormWindowState.Maximized Then kind.WindowState = FormWindowState.Maximized
                 tab.Tag = kind
                 tab.Text = kind.Text
                 tab.ToolTipText = kind.Text

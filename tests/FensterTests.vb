@@ -26,9 +26,14 @@ Public Class FensterTests
         Threading.Thread.Sleep(400)
         Application.DoEvents()
         Assert.That(leiste.Items(0).Text, [Is].EqualTo("Seite start"))
-        leiste.Items(0).PerformClick()
+        Assert.That(fenster.ActiveMdiChild, [Is].SameAs(zweiter))
+        Assert.That(zweiter.WindowState, [Is].EqualTo(FormWindowState.Maximized))
+        ' Wie ein Mausklick auf den Tab: unter Mono löst PerformClick nur dessen Click aus, nicht ItemClicked der Leiste.
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(leiste, {New ToolStripItemClickedEventArgs(leiste.Items(0))})
+        Threading.Thread.Sleep(400)
         Application.DoEvents()
         Assert.That(fenster.ActiveMdiChild, [Is].SameAs(erster))
+        Assert.That(erster.WindowState, [Is].EqualTo(FormWindowState.Maximized))
     End Sub
 
     <Test>
@@ -70,6 +75,20 @@ Public Class FensterTests
     End Sub
 
     <Test>
+    Public Sub Speichern_NurGeleseneStandardwerte_BleibenBeimNächstenStart()
+        For Each datei In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
+            IO.File.Delete(datei) ' wie beim ersten Start mit leerem Einstellungsordner
+        Next
+        MySettings.Default.Reload()
+        Dim fenster As New Form1()
+        fenster.Show()
+        Hilfen.Klicken(CType(fenster.MdiChildren(0), Browser).MetroButton4)
+        MySettings.Default.Reload()
+        Assert.That({MySettings.Default.home, MySettings.Default.search, MySettings.Default.useragent}, [Is].EqualTo({"http://startseite.example/", "Google", "Speedie Speednet (Standard)"}))
+        Assert.That(MySettings.Default.menucolor, [Is].EqualTo(Color.White))
+    End Sub
+
+    <Test>
     Public Sub UserAgent_ÜbernehmenUndZurücksetzen_NeuerTabSendetIhn()
         Dim tab = Hilfen.NeuesHauptfenster()
         Dim einstellungen = Forms.Einstellungen
@@ -80,6 +99,8 @@ Public Class FensterTests
         Assert.That(Hilfen.LetzterUserAgent, Does.Contain("Chrome/68"))
         Hilfen.Klicken(einstellungen.MetroButton13)
         Assert.That(MySettings.Default.useragent, [Is].EqualTo("Speedie Speednet (Standard)"))
+        Hilfen.Klicken(tab.Button11)
+        Assert.That(Hilfen.LetzterUserAgent, [Is].Null)
     End Sub
 
     <Test>
@@ -112,7 +133,7 @@ Public Class FensterTests
         Dim einstellungen = Forms.Einstellungen
         einstellungen.Show()
         Assert.That(einstellungen.MetroLabel9.Text, [Is].EqualTo(GetType(Form1).Assembly.GetName().Version.ToString()))
-        Assert.That(einstellungen.MetroLabel15.Text, [Is].EqualTo("Dr. Erika Beispiel"))
+        Assert.That(einstellungen.MetroLabel15.Text, [Is].EqualTo("Speednet"))
         Assert.That(einstellungen.MetroLabel19.Text, [Is].EqualTo(If(Environment.Is64BitOperatingSystem, "Ja", "Nein")))
         Assert.That(einstellungen.MetroLabel21.Text, [Is].EqualTo(Environment.MachineName))
         Assert.That(CLng(einstellungen.MetroLabel27.Text), [Is].GreaterThan(0))
@@ -128,7 +149,7 @@ Public Class FensterTests
                                box.OKButton.PerformClick()
                            End Sub)
         Hilfen.Klicken(tab.Button19)
-        Assert.That(gesehen, [Is].EqualTo("Speedie Speednet|Version " & GetType(Form1).Assembly.GetName().Version.ToString() & "|Dr. Erika Beispiel"))
+        Assert.That(gesehen, [Is].EqualTo("Speedie Speednet|Version " & GetType(Form1).Assembly.GetName().Version.ToString() & "|Speednet"))
         Assert.That(Forms.AboutBox1.Visible, [Is].False)
     End Sub
 

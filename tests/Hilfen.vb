@@ -34,11 +34,8 @@ Public Class Hilfen
             Dim daten As Byte()
             Aufrufe += 1
             If pfad = "/favicon.ico" AndAlso k.Request.Url.Host = "127.0.0.1" Then
-                Using bild As New Bitmap(16, 16), ms As New IO.MemoryStream()
-                    bild.SetPixel(1, 1, Color.Red)
-                    bild.Save(ms, Imaging.ImageFormat.Png)
-                    daten = ms.ToArray()
-                End Using
+                ' 32x32-Palettenbild (PNG8), weiß mit einem roten Punkt bei (1, 1).
+                daten = Convert.FromBase64String("iVBORw0KGgoAAAANSUhEUgAAACAAAAAgCAMAAABEpIrGAAAABlBMVEX/////AADrWueTAAAAFklEQVQ4y2NgIAgYCSsZBaNgFAxHAAAIHQACAVWV8AAAAABJRU5ErkJggg==")
             ElseIf pfad = "/favicon.ico" Then
                 k.Response.StatusCode = 404
                 daten = {}
@@ -46,6 +43,7 @@ Public Class Hilfen
                 LetzterUserAgent = k.Request.UserAgent
                 daten = Text.Encoding.UTF8.GetBytes("<html><head><title>Seite " & pfad.Trim("/"c) & "</title></head><body>Inhalt von " & pfad & ", Aufruf " & Aufrufe & "</body></html>")
             End If
+            k.Response.ContentLength64 = daten.Length ' mit Content-Length hält der Client die Verbindung offen (Keep-Alive)
             k.Response.OutputStream.Write(daten, 0, daten.Length)
             k.Response.Close()
         Loop

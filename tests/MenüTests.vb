@@ -80,6 +80,20 @@ Public Class MenüTests
     End Sub
 
     <Test>
+    Public Sub Lesezeichen_NeuerTabÜbernimmtSie_ZuletztGeschlossenerTabBehältSie()
+        MySettings.Default.bookmarks = New Specialized.StringCollection()
+        Hilfen.Klicken(Tab.MetroButton19)
+        Tab.GeckoWebBrowser1.Navigate(Hilfen.Adresse & "gemerkt")
+        Hilfen.Klicken(Tab.Button7)
+        Hilfen.Klicken(Tab.Button11)
+        Dim zweiter = LetzterTab()
+        Assert.That(zweiter.ListBox2.Items.Cast(Of String), [Is].EqualTo({Hilfen.Adresse & "gemerkt"}))
+        Hilfen.Klicken(zweiter.MetroButton4)
+        MySettings.Default.Reload()
+        Assert.That(MySettings.Default.bookmarks.Cast(Of String), [Is].EqualTo({Hilfen.Adresse & "gemerkt"}))
+    End Sub
+
+    <Test>
     Public Sub Lesezeichenliste_ÖffnenLöschenUndAlleÖffnen()
         Hilfen.Klicken(Tab.Button11)
         Dim zweiter = LetzterTab()
@@ -125,7 +139,9 @@ Public Class MenüTests
 
     <Test>
     Public Sub Chronik_ÖffnenLöschenUndLeeren()
-        Tab.Timer1.Stop()
+        For Each reiter In Application.OpenForms.OfType(Of Browser)()
+            reiter.Timer1.Stop() ' kein Tick eines anderen Tabs trägt währenddessen Seiten in die Chronik ein
+        Next
         Forms.lesezeichenchronik.ListBox2.Items.Clear()
         For Each seite In {"früher", "später"}
             Tab.GeckoWebBrowser1.Navigate(Hilfen.Adresse & seite)
@@ -142,6 +158,7 @@ Public Class MenüTests
         Hilfen.Klicken(Tab.MetroButton15)
         Assert.That(Tab.GeckoWebBrowser1.Url.ToString(), [Is].EqualTo(Hilfen.Adresse & "früher"))
         Tab.InNeuemTabÖffnenToolStripMenuItem.PerformClick()
+        LetzterTab().Timer1.Stop() ' sonst trägt sein Tick die Seite noch einmal in die Chronik ein
         Assert.That(LetzterTab().GeckoWebBrowser1.Url.ToString(), [Is].EqualTo(Hilfen.Adresse & "früher"))
         Tab.LöschenToolStripMenuItem.PerformClick()
         Assert.That(Forms.lesezeichenchronik.ListBox2.Items, Has.No.Member(Hilfen.Adresse & "früher"))
@@ -171,6 +188,14 @@ Public Class MenüTests
     Public Sub Kalender_ÖffnenUndSchließen()
         Hilfen.Klicken(Tab.Button9)
         Assert.That(Tab.Panel5.Visible, [Is].True)
+        Dim kalender = Tab.MonthCalendar1
+        Assert.That(Tab.Panel5.ClientRectangle.Contains(kalender.Bounds), [Is].True)
+        Using bild As New Bitmap(kalender.Width, kalender.Height)
+            kalender.DrawToBitmap(bild, New Rectangle(Point.Empty, bild.Size))
+            ' Die mittleren Tageszeilen haben schwarze Ziffern, ohne Tage bliebe dort alles weiß.
+            Dim ziffern = (From x In Enumerable.Range(0, bild.Width), y In Enumerable.Range(bild.Height * 2 \ 5, bild.Height \ 5) Where bild.GetPixel(x, y).GetBrightness() < 0.3).Count()
+            Assert.That(ziffern, [Is].GreaterThan(0))
+        End Using
         Hilfen.Klicken(Tab.MetroButton6)
         Assert.That(Tab.Panel5.Visible, [Is].False)
         Hilfen.Klicken(Tab.MetroButton3)

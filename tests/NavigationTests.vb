@@ -112,6 +112,18 @@ Public Class NavigationTests
     End Sub
 
     <Test>
+    Public Sub Timer1_ZehnTabsVomSelbenHost_JederMitFaviconOhneWarten()
+        Dim uhr = Stopwatch.StartNew()
+        For i = 1 To 10
+            Hilfen.Klicken(Tab.Button11)
+            Dim neu = CType(Tab.MdiParent.MdiChildren.Last(), Browser)
+            Hilfen.Ticken(neu.Timer1)
+            Assert.That(neu.PictureBox1.Image, [Is].Not.Null)
+        Next
+        Assert.That(uhr.Elapsed.TotalSeconds, [Is].LessThan(10))
+    End Sub
+
+    <Test>
     Public Sub Sicherheitsanzeige_HttpUndHttps()
         Gehe(Hilfen.Adresse & "unsicher")
         Hilfen.Ticken(Tab.Timer2)
