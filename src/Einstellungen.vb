@@ -87,12 +87,14 @@ Partial Public Class Einstellungen
             ' The ShellNew key with NullFile lets the Explorer "New" menu create an empty file of
             ' this type.
             mykey2.SetValue("Nullfile", "")
+            mykey.Close()
+            mykey2.Close()
             'erstellt den Schlüssel für die befehlsausführung der Datei
             wert1 = namedesdateityps
-            ' The program path is quoted so paths with spaces stay one argument. The shell
-            ' replaces %1 with the opened file. Example: C:\Apps\sn.exe becomes "C:\Apps\sn.exe"
-            ' %1.
-            wert2 = """" & pfadzuprogramm & """ %1"
+            ' The program path and %1 are quoted so paths with spaces stay one argument each. The
+            ' shell replaces %1 with the opened file. Example: C:\Apps\sn.exe becomes
+            ' "C:\Apps\sn.exe" "%1".
+            wert2 = """" & pfadzuprogramm & """ ""%1"""
             wert3 = """" & pfadzuicon & """"
             ' This key is named after the file type, not the extension. It holds the open command
             ' and the icon.
@@ -103,6 +105,9 @@ Partial Public Class Einstellungen
             'und den icon-schlüssel
             mykey3 = My.Computer.Registry.ClassesRoot.CreateSubKey(wert1 & "\DefaultIcon")
             mykey3.SetValue("", wert3)
+            mykey.Close()
+            mykey2.Close()
+            mykey3.Close()
             Registerfile = 1
         Catch
             Registerfile = 0
@@ -173,7 +178,7 @@ Partial Public Class Einstellungen
 
     Private Sub MetroButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton7.Click
         Me.MetroTextbox3.Text = "Speedie Speednet - Startseite"
-        Me.MetroTextbox4.Text = "Speedie Speednet - Startseite"
+        Me.MetroTextbox4.Text = "http://startseite.example/"
         Me.TextBox2.Text = "http://startseite.example/"
     End Sub
 
@@ -198,7 +203,7 @@ Partial Public Class Einstellungen
 
     Private Sub MetroButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton10.Click
         Me.MetroTextbox3.Text = "Speedie Speednet - Startseite"
-        Me.MetroTextbox4.Text = "Speedie Speednet - Startseite"
+        Me.MetroTextbox4.Text = "http://startseite.example/"
         Me.TextBox2.Text = "http://startseite.example/"
         ' Unlike MetroButton11, this resets to the default start page and saves it to disk at
         ' once.

@@ -15,15 +15,18 @@ Public Class Form1
     End Function
 
     Public Function convBMPtoICO(ByVal theBMP As Image, ByVal newSize As Size) As Icon
-        Dim bm As New Bitmap(theBMP, newSize)
-        Dim hIcon As IntPtr = bm.GetHicon()
-        Return System.Drawing.Icon.FromHandle(hIcon)
+        Using bm As New Bitmap(theBMP, newSize)
+            Dim hIcon As IntPtr = bm.GetHicon()
+            convBMPtoICO = CType(System.Drawing.Icon.FromHandle(hIcon).Clone(), Icon)
+            DestroyIcon(hIcon)
+        End Using
     End Function
 
     Private Const GWL_EXSTYLE As Integer = -20
     Private Const WS_EX_CLIENTEDGE As Integer = &H200
     Private Declare Function GetWindowLong Lib "user32" Alias "GetWindowLongA" (ByVal handle As System.IntPtr, ByVal nIndex As Integer) As Integer
     Private Declare Function SetWindowLong Lib "user32" Alias "SetWindowLongA" (ByVal handle As System.IntPtr, ByVal nIndex As Integer, ByVal dwNewLong As Integer) As Integer
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As System.IntPtr) As Boolean
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -56,11 +59,11 @@ Public Class Form1
         Einstellungen.MetroTextbox4.Text = My.Settings.home
         Einstellungen.TextBox2.Text = My.Settings.home
         Einstellungen.MetroLabel5.Text = My.Settings.search
-        ' For the default home page the two Metro boxes show the page title instead of the URL.
+        ' For the default home page MetroTextbox3 shows the page title instead of the URL.
         ' TextBox2 keeps the URL used for navigation.
         If Einstellungen.TextBox2.Text = "http://startseite.example/" Then
             Einstellungen.MetroTextbox3.Text = "Speedie Speednet - Startseite"
-            Einstellungen.MetroTextbox4.Text = "Speedie Speednet - Startseite"
+            Einstellungen.MetroTextbox4.Text = "http://startseite.example/"
         End If
         Dim childform As New Browser
         ' MdiParent must be set before Show so the browser opens as a tab inside this window.

@@ -1,6 +1,12 @@
-/* Stand-in for Windows' dwmapi.dll and the user32 window-long pair that Form1_Load calls; built
-   into libdwmapi.so and libuser32.so beside the exe, where Mono finds them. */
+/* Stand-in for Windows' dwmapi.dll, the user32 window-long pair that Form1_Load calls and user32's
+   DestroyIcon that convBMPtoICO calls; built into libdwmapi.so and libuser32.so beside the exe,
+   where Mono finds them. */
 #include <stdint.h>
+
+/* Under Mono an icon handle from Bitmap.GetHicon is a libgdiplus image. */
+int GdipDisposeImage(void *image);
+
+int DestroyIcon(void *icon) { return GdipDisposeImage(icon) == 0; }
 
 int DwmExtendFrameIntoClientArea(void *hwnd, void *margins) { return 0; }
 

@@ -124,7 +124,7 @@ Public Class FensterTests
         For Each endung In {".htm", ".html"}
             Dim typ = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(endung).GetValue("")
             Dim befehl = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(typ & "\shell\open\command").GetValue("")
-            Assert.That(befehl, Does.Contain(System.Windows.Forms.Application.ExecutablePath))
+            Assert.That(befehl, [Is].EqualTo("""" & System.Windows.Forms.Application.ExecutablePath & """ ""%1"""))
         Next
     End Sub
 
