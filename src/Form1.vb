@@ -34,8 +34,7 @@ Public Class Form1
         ' Only the top edge is extended, by 30 pixels, giving a glass title area while the other
         ' sides keep the normal frame.
         Dim frameMargins = New MARGINS() With {.Left = 0, .Right = 0, .Top = 30, .Bottom = 0}
-        Dim hWnd = Me.Handle
-        Dim result = DwmExtendFrameIntoClientArea(hWnd, frameMargins)
+        DwmExtendFrameIntoClientArea(Me.Handle, frameMargins)
         ' Black pixels inside the extended frame are drawn as glass, so this black back color is
         ' what makes the top strip transparent.
         Me.BackColor = Color.Black

@@ -1,0 +1,2 @@
+Class MyGeckoClass
+End Class

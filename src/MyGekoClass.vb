@@ -1,2 +1,0 @@
-Class MyGekoClass
-End Class
