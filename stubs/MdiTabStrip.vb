@@ -32,6 +32,7 @@ Namespace Global.MdiTabStrip
         Public Sub New()
             MyBase.New()
             GripStyle = ToolStripGripStyle.Hidden
+            Renderer = New TabZeichner()
             Items.Add(NeuerTab)
         End Sub
 
@@ -80,8 +81,10 @@ Namespace Global.MdiTabStrip
         Private Sub Hauptfenster_MdiChildActivate(sender As Object, e As EventArgs) Handles Hauptfenster.MdiChildActivate, Abgleich.Tick
             If Hauptfenster Is Nothing Then Return
             Dim kinder = Hauptfenster.MdiChildren
+            Dim neuAnordnen = False
             Do While Items.Count - 1 > kinder.Length
                 Items.RemoveAt(Items.Count - 2)
+                neuAnordnen = True
             Loop
             For i = 0 To kinder.Length - 1
                 If i = Items.Count - 1 Then Items.Insert(i, New ToolStripButton With {.AutoSize = False, .ImageAlign = ContentAlignment.MiddleLeft, .TextAlign = ContentAlignment.MiddleLeft})
@@ -96,9 +99,12 @@ Namespace Global.MdiTabStrip
                     tab.Image = If(kind.Icon Is Nothing, Nothing, kind.Icon.ToBitmap())
                 End If
                 tab.Font = If(aktiv, ActiveTabFont, InactiveTabFont)
-                tab.Width = Math.Max(MinTabWidth, Math.Min(MaxTabWidth, TextRenderer.MeasureText(kind.Text, tab.Font).Width + 30))
+                Dim breite = Math.Max(MinTabWidth, Math.Min(MaxTabWidth, TextRenderer.MeasureText(kind.Text, tab.Font).Width + 30))
+                If tab.Width <> breite Then neuAnordnen = True
+                tab.Width = breite
                 CType(tab, ToolStripButton).Checked = aktiv
             Next
+            If neuAnordnen Then PerformLayout()
         End Sub
 
         Protected Overrides Sub OnItemClicked(e As ToolStripItemClickedEventArgs)
@@ -106,6 +112,17 @@ Namespace Global.MdiTabStrip
             Dim kind = TryCast(e.ClickedItem.Tag, Form)
             If kind IsNot Nothing Then kind.Activate()
         End Sub
+
+        ' Schneidet den Text eines Tabs an dessen Rand ab, statt ihn in den nächsten Tab zu zeichnen.
+        Private Class TabZeichner
+            Inherits ToolStripProfessionalRenderer
+
+            Protected Overrides Sub OnRenderItemText(e As ToolStripItemTextRenderEventArgs)
+                e.TextRectangle = Rectangle.Intersect(e.TextRectangle, New Rectangle(Point.Empty, e.Item.Size))
+                e.TextFormat = e.TextFormat Or TextFormatFlags.EndEllipsis
+                MyBase.OnRenderItemText(e)
+            End Sub
+        End Class
     End Class
 
 End Namespace
